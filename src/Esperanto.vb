@@ -463,7 +463,8 @@ klaar:
         PictureBox3.Visible = True
     End Sub
     Sub ToonFiguur1()
-        Dim Towards = Application.StartupPath & "\Figuroj" & "\"
+        ' The system's own separator: under Mono, Image.FromFile does not map a "\" in the path.
+        Dim Towards = Path.Combine(Application.StartupPath, "Figuroj") & Path.DirectorySeparatorChar
         PictureBox1.Visible = True
         FiguurWeg.Visible = True
         ' Image.FromFile throws if the bitmap is missing, and it keeps the file open while the
@@ -471,13 +472,13 @@ klaar:
         PictureBox1.Image = Drawing.Image.FromFile(Towards + Figuur + ".bmp")
     End Sub
     Sub ToonFiguur2()
-        Dim toewards = Application.StartupPath & "\Figuroj" & "\"
+        Dim toewards = Path.Combine(Application.StartupPath, "Figuroj") & Path.DirectorySeparatorChar
         PictureBox2.Visible = True
         FiguurWeg.Visible = True
         PictureBox2.Image = Drawing.Image.FromFile(toewards + Figuur + ".bmp")
     End Sub
     Sub ToonFiguur3()
-        Dim toewards = Application.StartupPath & "\Figuroj" & "\"
+        Dim toewards = Path.Combine(Application.StartupPath, "Figuroj") & Path.DirectorySeparatorChar
         PictureBox3.Visible = True
         FiguurWeg.Visible = True
         PictureBox3.Image = Drawing.Image.FromFile(toewards + Figuur + ".bmp")

@@ -1,0 +1,4 @@
+kaboyfok
+kajoyrakpart
+katidoykiscica
+katoymacskaxzházimacska

@@ -1,0 +1,2 @@
+ŝipeto 000 0yŝipeto - Malgranda ŝipo.
+ŝipo 000 0yŝipo - Granda veturilo por la maro.xzLa ŝipo velas al la haveno.
