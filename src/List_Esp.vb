@@ -81,7 +81,9 @@ Public Class List_Esp
             End If
             'remove one letter
             UVorto = Mid(UVorto, 1, Len(UVorto) - 1)
-            ' The TextBox removes the character itself; UVorto is shortened to stay in step.
+            ' The TextBox removes the character itself; UVorto and Vorto are shortened to stay in
+            ' step, so the next search is for what the box shows.
+            Vorto = UVorto : Call OmzettenUkodo()
             Exit Sub
 
             'Cannot begin with Space
@@ -258,7 +260,7 @@ ER1:
                             Z4 = Mid(Vorto, 1, ZP - 1)
                             ZY = Mid(Vorto, ZP + 1, Len(Vorto))
                             If Mid(ZoekWoord, 1, Len(Z4)) = Z4 Then
-                                If Mid(ZoekWoord, Len(Z4) + 2, Len(Z4)) = ZY Then
+                                If Mid(ZoekWoord, Len(Z4) + 2, Len(ZY)) = ZY Then
                                     Call SchermOpvullen()
                                     Me.Lijst1.Rows.Add(Woord1, Gegevens)
                                     Continue For
@@ -319,8 +321,9 @@ ER1:    Me.Lijst1.Cursor = System.Windows.Forms.Cursors.Default
         Dim ZY As Object
         Dim QO As Integer
 
-        ' Drops one leading *, space or ?; Vorto is shared, so later lines of the running search
-        ' compare against the shortened value.
+        ' Drops one leading *, space or ? for the highlighting alone; Vorto is put back at the end,
+        ' so every line of the running search compares with the same input.
+        Dim Bewaar As String = Vorto
         If InStr(Vorto, "*") = 1 Then
             Vorto = Mid(Vorto, 2, Len(Vorto))
         End If
@@ -354,6 +357,7 @@ ER1:    Me.Lijst1.Cursor = System.Windows.Forms.Cursors.Default
             If (Mid(Gegevens, ZY, 3)) = "xzÿ" Then Mid(Gegevens, ZY, 3) = "  ÿ"
         Next ZY
         X = X + 1
+        Vorto = Bewaar
     End Sub
 
 #Region "Opruimen van het scherm"
