@@ -83,6 +83,7 @@ Public Class EsperantoTests
     Sub PicturesOfAnEntryShowAndHide()
         Dim E = Open()
         Typ(E.TextWoord, "kab" & vbCr)
+        Assert.Equal({"kabo - Pinta terpeco, kiu eniras en la maron.", "La Kabo de Bona Espero."}, Regels(E.TextBox3))
         E.FiguurAan.PerformClick()
         Assert.True(E.PictureBox1.Visible And E.PictureBox2.Visible And E.PictureBox3.Visible)
         Assert.NotNull(E.PictureBox3.Image)
