@@ -17,7 +17,6 @@ Module Gebruiker
         For Each Open As Form In New ArrayList(Application.OpenForms)
             Open.Dispose()
         Next
-        Vormen().Hoofdmenu.Dispose()
         Vormen().Hoofdmenu.Show()
         Return Vormen().Hoofdmenu
     End Function
@@ -35,8 +34,8 @@ Module Gebruiker
 
     ''' <summary>
     ''' Types each character into the box: KeyDown, KeyPress, then the box inserts the (possibly
-    ''' replaced) character unless the handler took it. vbBack is the Backspace key and
-    ''' ChrW(8) after a "^" is Ctrl+H; "^" before a letter holds Ctrl down.
+    ''' replaced) character unless the handler took it. vbBack is the Backspace key; "^" before
+    ''' a letter holds Ctrl down, so "^H" is Ctrl+H.
     ''' </summary>
     Sub Typ(Box As TextBox, Tekst As String)
         Dim Ctrl As Boolean = False
