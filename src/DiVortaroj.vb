@@ -94,10 +94,10 @@ Partial Public Class DiVortaroj
          KeyAscii = 248
       ElseIf KeyAscii < 65 Or KeyAscii > 122 Then
          KeyAscii = 0
-         Exit Sub
+         GoTo Label2
       ElseIf KeyAscii > 90 And KeyAscii < 97 Then
          KeyAscii = 0
-         Exit Sub
+         GoTo Label2
       End If
 Label0:
       ' KeyPress fires before the TextBox inserts the character, so the new character is appended

@@ -121,10 +121,10 @@ Public Class Esperanto
         If KeyAscii = 119 Then : KeyAscii = 229 : GoTo klaar : End If
         If KeyAscii = 120 Then : KeyAscii = 230 : GoTo klaar : End If
         If KeyAscii = 121 Then : KeyAscii = 248 : GoTo klaar : End If
-        ' Any character outside A-Z and a-z, including Enter after the entry is shown, leaves the
-        ' handler here without a search.
-        If KeyAscii < 65 Or KeyAscii > 122 Then KeyAscii = 0 : Return
-        If KeyAscii > 90 And KeyAscii < 97 Then KeyAscii = 0 : Return
+        ' Any character outside A-Z and a-z, including Enter after the entry is shown, is refused
+        ' without a search.
+        If KeyAscii < 65 Or KeyAscii > 122 Then KeyAscii = 0 : GoTo klaar2
+        If KeyAscii > 90 And KeyAscii < 97 Then KeyAscii = 0 : GoTo klaar2
 
 klaar:
         ' The text box does not hold the new key yet, so the key is appended to the current text.

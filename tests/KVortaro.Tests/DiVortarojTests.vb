@@ -16,6 +16,16 @@ Public Class DiVortarojTests
     End Sub
 
     <Fact>
+    Sub ADigitAndEnterStayOutOfTheWord()
+        Start().AnglaKnop.PerformClick()
+        Dim D = Vormen().DiVortaroj
+        Typ(D.TextWoord, "ka1t" & vbCr)
+        Assert.Equal("kato", D.TextWoord.Text)
+        Typ(D.TextWoord, "j")
+        Assert.Equal(" 5: 4", D.Teller.Text)
+    End Sub
+
+    <Fact>
     Sub NextAndPreviousMoveThroughTheLetter()
         Start().AnglaKnop.PerformClick()
         Dim D = Vormen().DiVortaroj

@@ -49,6 +49,17 @@ Public Class EsperantoTests
     End Sub
 
     <Fact>
+    Sub ADigitAndEnterStayOutOfTheWord()
+        Dim E = Open()
+        Typ(E.TextWoord, "ka1t")
+        Assert.Equal(" 3: 10", E.Teller.Text)
+        Typ(E.TextWoord, vbCr)
+        Assert.Equal("kato", E.TextWoord.Text)
+        Typ(E.TextWoord, "j")
+        Assert.Equal(" 11: 10", E.Teller.Text)
+    End Sub
+
+    <Fact>
     Sub AlphabeticalOrderReadsTheTxxFilesAndBack()
         Dim E = Open()
         E.AlfaKnop.PerformClick()
