@@ -7,6 +7,8 @@ Public Class Help
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Me.Close()
         If HLP = 0 Then Hoofdmenu.Show()
+        ' The vignette button may have set PRG to 0; the Esperanto form works with its own 1.
+        If HLP = -1 Then PRG = 1
     End Sub
 
     Private Sub VinjetKnop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VinjetKnop.Click

@@ -38,4 +38,21 @@ Public Class ToetsenHelpTests
         Assert.True(Vormen().Esperanto.Visible)
         Assert.False(H.Visible)
     End Sub
+
+    <Fact>
+    Sub AfterHelpsVignetteListTheEsperantoFormsListSearchesAgain()
+        Dim H = Start()
+        H.EsperantoKnop.PerformClick()
+        Vormen().Esperanto.Button1.PerformClick()
+        Vormen().Help.VinjetKnop.PerformClick()
+        Vormen().Vignet_Esp.OK_Button.PerformClick()
+        Vormen().Help.OK_Button.PerformClick()
+        Vormen().Esperanto.VinjetKnop.PerformClick()
+        Dim V = Vormen().Vignet_Esp
+        V.Lijst2.SelectedIndex = V.Lijst2.FindString("   %")
+        Assert.Contains("kometo", Regels(V.RichTextBox1))
+        Assert.Equal("La vortaro enhavas  3- foje la vinjeton 'astronomio'", V.KeuzeText.Text)
+        V.OK_Button.PerformClick()
+        Assert.True(H.Visible)
+    End Sub
 End Class
