@@ -135,13 +135,13 @@ klaar:
 controle:
         ' Sets Letter from the first character. Letter picks the file to read.
         Call InstellenLetter()
-        If InStr(UVorto, Chr(230)) <> 0 Then Mid(UVorto, InStr(UVorto, Chr(230)), 1) = "ĉ" ' C-Sufikso
-        If InStr(UVorto, Chr(248)) <> 0 Then Mid(UVorto, InStr(UVorto, Chr(248)), 1) = "ĝ" ' G-Sufikso
-        If InStr(UVorto, Chr(240)) <> 0 Then Mid(UVorto, InStr(UVorto, Chr(240)), 1) = "ĥ" ' H-Sufikso
-        If InStr(UVorto, Chr(229)) <> 0 Then Mid(UVorto, InStr(UVorto, Chr(229)), 1) = "ĵ" ' J-Sufikso
-        If InStr(UVorto, Chr(254)) <> 0 Then Mid(UVorto, InStr(UVorto, Chr(254)), 1) = "ŝ" ' S-Sufikso
-        If InStr(UVorto, Chr(253)) <> 0 Then Mid(UVorto, InStr(UVorto, Chr(253)), 1) = "ŭ" ' U-Sufikso
-        If Letter = " " Then ZoekenKnopEsp.Visible = False : OpkuisenEsp() : GoTo klaar2
+        Do While InStr(UVorto, Chr(230)) <> 0 : Mid(UVorto, InStr(UVorto, Chr(230)), 1) = "ĉ" : Loop ' C-Sufikso
+        Do While InStr(UVorto, Chr(248)) <> 0 : Mid(UVorto, InStr(UVorto, Chr(248)), 1) = "ĝ" : Loop ' G-Sufikso
+        Do While InStr(UVorto, Chr(240)) <> 0 : Mid(UVorto, InStr(UVorto, Chr(240)), 1) = "ĥ" : Loop ' H-Sufikso
+        Do While InStr(UVorto, Chr(229)) <> 0 : Mid(UVorto, InStr(UVorto, Chr(229)), 1) = "ĵ" : Loop ' J-Sufikso
+        Do While InStr(UVorto, Chr(254)) <> 0 : Mid(UVorto, InStr(UVorto, Chr(254)), 1) = "ŝ" : Loop ' S-Sufikso
+        Do While InStr(UVorto, Chr(253)) <> 0 : Mid(UVorto, InStr(UVorto, Chr(253)), 1) = "ŭ" : Loop ' U-Sufikso
+        If Letter = "  " Or Letter = "--" Then ZoekenKnopEsp.Visible = False : OpkuisenEsp() : GoTo klaar2
         If Letter = "" Then ZoekenKnopEsp.Visible = False : OpkuisenEsp() : GoTo klaar2
         If Asc(Letter) = Windows.Forms.Keys.Enter Then ZoekenKnopEsp.Visible = False : GoTo klaar2
         ' A nonzero TROV marks that a search has run. Kompleta_Vortaro and Alfa_Vortaro check it
@@ -162,11 +162,11 @@ controle:
         TXT.Close()
         N = I - 1
         LE = Len(UVorto)
-        ' Linear search for the first headword whose lowercased start equals UVorto. With no match
-        ' IJ ends at N + 1, which the TROV > N branch below reports with two beeps.
+        ' Linear search for the first headword whose start equals UVorto, both lowercased. With no
+        ' match IJ ends at N + 1, which the TROV > N branch below reports with two beeps.
         For IJ = 1 To N
             BL = InStr(Tekst(IJ), UVorto)
-            If LCase(Mid(Woord(IJ), 1, LE)) = UVorto Then Exit For
+            If LCase(Mid(Woord(IJ), 1, LE)) = LCase(UVorto) Then Exit For
         Next IJ
         TROV = IJ
         Lijst.Items.Clear()
@@ -242,7 +242,7 @@ klaar:
             Do
                 P = InStr(Gegevens, "yyy")
                 If P = 0 Then Exit Do
-                Gegevens = Mid(Gegevens, 1, P - 1) + LF + LF + Lijn + LF + Mid(Gegevens, P + 3, Len(Gegevens) - Len(Vorto))
+                Gegevens = Mid(Gegevens, 1, P - 1) + LF + LF + Lijn + LF + Mid(Gegevens, P + 3, Len(Gegevens))
             Loop While P <> 0
         End If
         Teller.Text = Str(TROV) & ":" & Str(N)
@@ -469,18 +469,21 @@ klaar:
         FiguurWeg.Visible = True
         ' Image.FromFile throws if the bitmap is missing, and it keeps the file open while the
         ' image is in use.
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
         PictureBox1.Image = Drawing.Image.FromFile(Towards + Figuur + ".bmp")
     End Sub
     Sub ToonFiguur2()
         Dim toewards = Path.Combine(Application.StartupPath, "Figuroj") & Path.DirectorySeparatorChar
         PictureBox2.Visible = True
         FiguurWeg.Visible = True
+        If PictureBox2.Image IsNot Nothing Then PictureBox2.Image.Dispose()
         PictureBox2.Image = Drawing.Image.FromFile(toewards + Figuur + ".bmp")
     End Sub
     Sub ToonFiguur3()
         Dim toewards = Path.Combine(Application.StartupPath, "Figuroj") & Path.DirectorySeparatorChar
         PictureBox3.Visible = True
         FiguurWeg.Visible = True
+        If PictureBox3.Image IsNot Nothing Then PictureBox3.Image.Dispose()
         PictureBox3.Image = Drawing.Image.FromFile(toewards + Figuur + ".bmp")
     End Sub
     Private Sub FiguurWeg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FiguurWeg.Click
@@ -751,6 +754,7 @@ klaar:
             TextVort(I) = TXT.ReadLine
             XYZ = InStr(TextVort(I), "y")
             If XYZ = 0 Then
+                TXT.Close()
                 If ANG <> 0 Then TextBox3.Text = " Mi ne trovis la vorton en la angla vortaro." : GoTo kontroli
                 If NED <> 0 Then TextBox3.Text = " Mi ne trovis la vorton en la nederlanda vortaro." : GoTo kontroli
                 If FRA <> 0 Then TextBox3.Text = " Mi ne trovis la vorton en la franca vortaro." : GoTo kontroli

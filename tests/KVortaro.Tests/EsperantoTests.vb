@@ -60,6 +60,16 @@ Public Class EsperantoTests
     End Sub
 
     <Fact>
+    Sub ALeadingSpaceClearsAndACapitalSearches()
+        Dim E = Open()
+        Typ(E.TextWoord, " ")
+        Assert.Equal(0, E.Lijst.Items.Count)
+        Muisklik(E.AnderWoordEsp)
+        Typ(E.TextWoord, "Kat")
+        Assert.Equal(" 3: 10", E.Teller.Text)
+    End Sub
+
+    <Fact>
     Sub AlphabeticalOrderReadsTheTxxFilesAndBack()
         Dim E = Open()
         E.AlfaKnop.PerformClick()
@@ -67,6 +77,11 @@ Public Class EsperantoTests
         Typ(E.TextWoord, "kat")
         Assert.Equal("katido", E.Lijst.Items(0))
         Assert.Equal(" 5: 11", E.Teller.Text)
+        ' Back from a long headword, the short entry keeps its whole explanation.
+        Muisklik(E.AnderWoordEsp)
+        Typ(E.TextWoord, "elek" & vbCr)
+        E.VorigeKnopEsp.PerformClick()
+        Assert.Equal("La kvina litero de la alfabeto.", Regels(E.TextBox3).Last())
         E.KV_knop.PerformClick()
         Assert.Equal(1, Alfa)
         Typ(E.TextWoord, "kat")
@@ -88,6 +103,10 @@ Public Class EsperantoTests
         Assert.Equal("HX", Letter)
         Typ(E.TextWoord, "^C")
         Assert.Equal("ĥĉ", UVorto)
+        ' Every ĝ of the word stands as ĝ, not only the first.
+        Muisklik(E.AnderWoordEsp)
+        Typ(E.TextWoord, "qanyiy")
+        Assert.Equal("ŝanĝiĝi", Lijst(E))
     End Sub
 
     <Fact>
