@@ -113,28 +113,28 @@ Label1:
         InstellenLetter()
         ' UVorto is the form compared against the file, so placeholders are turned back into the
         ' real Esperanto letters. Vorto keeps the placeholders.
-        If InStr(UVorto, Chr(230)) <> 0 Then
+        Do While InStr(UVorto, Chr(230)) <> 0
             Mid(UVorto, InStr(UVorto, Chr(230)), 1) = "ĉ"
-        End If
-        If InStr(UVorto, Chr(248)) <> 0 Then
+        Loop
+        Do While InStr(UVorto, Chr(248)) <> 0
             Mid(UVorto, InStr(UVorto, Chr(248)), 1) = "ĝ"
-        End If
-        If InStr(UVorto, Chr(240)) <> 0 Then
+        Loop
+        Do While InStr(UVorto, Chr(240)) <> 0
             Mid(UVorto, InStr(UVorto, Chr(240)), 1) = "ĥ"
-        End If
-        If InStr(UVorto, Chr(229)) <> 0 Then
+        Loop
+        Do While InStr(UVorto, Chr(229)) <> 0
             Mid(UVorto, InStr(UVorto, Chr(229)), 1) = "ĵ"
-        End If
-        If InStr(UVorto, Chr(254)) <> 0 Then
+        Loop
+        Do While InStr(UVorto, Chr(254)) <> 0
             Mid(UVorto, InStr(UVorto, Chr(254)), 1) = "ŝ"
-        End If
-        If InStr(UVorto, Chr(253)) <> 0 Then
+        Loop
+        Do While InStr(UVorto, Chr(253)) <> 0
             Mid(UVorto, InStr(UVorto, Chr(253)), 1) = "ŭ"
-        End If
-        If InStr(UVorto, Chr(253)) <> 0 Then
+        Loop
+        Do While InStr(UVorto, Chr(253)) <> 0
             Mid(UVorto, InStr(UVorto, Chr(253)), 1) = "ŭ"
-        End If
-        If Letter = " " Then
+        Loop
+        If Letter = "  " Or Letter = "--" Then
             ZoekenKnopEsp.Visible = False
             OpkuisenEsp()
             GoTo Label2
@@ -218,11 +218,11 @@ Label1:
         N = I - 1
         LE = Len(UVorto)
         Dim j%, K%
-        ' K is the first entry whose lowercased start equals UVorto. If none matches, the loop
-        ' ends with K = N + 1, and that TROV > N means "not found" everywhere else.
+        ' K is the first entry whose start equals UVorto, both lowercased. If none matches, the
+        ' loop ends with K = N + 1, and that TROV > N means "not found" everywhere else.
         For K = 1 To N
             BL = InStr(Tekst(K), UVorto)
-            If LCase(Mid(Woord(K), 1, LE)) = UVorto Then Exit For
+            If LCase(Mid(Woord(K), 1, LE)) = LCase(UVorto) Then Exit For
         Next K
         TROV = K
         Lijst.Items.Clear()

@@ -26,6 +26,17 @@ Public Class DiVortarojTests
     End Sub
 
     <Fact>
+    Sub AHyphenFirstClearsAndEachCodedLetterStandsAsItsLetter()
+        Start().AnglaKnop.PerformClick()
+        Dim D = Vormen().DiVortaroj
+        Typ(D.TextWoord, "-")
+        Assert.Equal("", D.Teller.Text)
+        Muisklik(D.AnderWoordEsp)
+        Typ(D.TextWoord, "qanyiy" & vbCr)
+        Assert.Equal("to change, to alter", D.TextBox3.Text)
+    End Sub
+
+    <Fact>
     Sub NextAndPreviousMoveThroughTheLetter()
         Start().AnglaKnop.PerformClick()
         Dim D = Vormen().DiVortaroj
