@@ -293,7 +293,7 @@ ER1:
                     Z4 = Mid(Vorto, 1, ZP - 1)
                     ZY = Mid(Vorto, ZP + 1, Len(Vorto))
                     If Mid(ZoekWoord, 1, Len(Z4)) = Z4 Then
-                        If Mid(ZoekWoord, Len(ZoekWoord) - Len(ZY) + 1, Len(ZY)) = ZY Then
+                        If Strings.Right(ZoekWoord, Len(ZY)) = ZY Then
                             Call SchermOpvullen()
                             Me.Lijst1.Rows.Add(Woord1, Gegevens)
                             Continue For
@@ -308,6 +308,7 @@ LaatsteTest:
                     Me.Lijst1.Rows.Add(Woord1, Gegevens)
                 End If
             Next ZX
+            LetterOpen.Close()
         Next ZZ     'ZZ 1-28
 
         TextWoord.Text = "La listo enhavas " & Str(X) & "- foje la vorton '" & UVorto & "'"
@@ -334,11 +335,11 @@ ER1:    Me.Lijst1.Cursor = System.Windows.Forms.Cursors.Default
             Vorto = Mid(Vorto, 2, Len(Vorto))
         End If
 
-        C = InStr(LCase(Gegevens), Woord1)
         If Mid(Gegevens, 1, 1) = "z" Then
 
             Gegevens = Mid(Gegevens, 2, Len(Gegevens))
         End If
+        C = InStr(LCase(Gegevens), Woord1)
         ' Upper-cases Len(Vorto) characters from where the headword appears in the text; if it
         ' does not appear (C = 0), nothing is marked.
         For QO = 1 To Len(Vorto) 'vic's
@@ -353,8 +354,8 @@ ER1:    Me.Lijst1.Cursor = System.Windows.Forms.Cursors.Default
             ' length: xzxz (4) becomes two CRLFs (4), yyy three spaces, xz one CRLF.
             If (Mid(Gegevens, ZY, 4)) = "xzxz" Then Mid(Gegevens, ZY, 4) = vbCrLf & vbCrLf
             If (Mid(Gegevens, ZY, 3)) = "yyy" Then Mid(Gegevens, ZY, 3) = "   "
-            If (Mid(Gegevens, ZY, 2)) = "xz" Then Mid(Gegevens, ZY, 2) = vbCrLf
             If (Mid(Gegevens, ZY, 3)) = "xzÿ" Then Mid(Gegevens, ZY, 3) = "  ÿ"
+            If (Mid(Gegevens, ZY, 2)) = "xz" Then Mid(Gegevens, ZY, 2) = vbCrLf
         Next ZY
         X = X + 1
         Vorto = Bewaar
@@ -423,17 +424,16 @@ ER1:    Me.Lijst1.Cursor = System.Windows.Forms.Cursors.Default
 
     ''' <summary>
     ''' Turns the codes set in KeyPress (230, 248, 240, 229, 254, 253) into ĉ ĝ ĥ ĵ ŝ ŭ so Vorto
-    ''' compares with the word files. Each code is replaced at its first place only; 253 is tried
-    ''' twice.
+    ''' compares with the word files. Each code is replaced wherever it stands.
     ''' </summary>
     Sub OmzettenUkodo()
         'Ekondam Chr(214) <=> Chr(08) BACKSPACE in unikodo.
-        If InStr(Vorto, Chr(230)) <> 0 Then Mid(Vorto, InStr(Vorto, Chr(230)), 1) = "ĉ"
-        If InStr(Vorto, Chr(248)) <> 0 Then Mid(Vorto, InStr(Vorto, Chr(248)), 1) = "ĝ"
-        If InStr(Vorto, Chr(240)) <> 0 Then Mid(Vorto, InStr(Vorto, Chr(240)), 1) = "ĥ"
-        If InStr(Vorto, Chr(229)) <> 0 Then Mid(Vorto, InStr(Vorto, Chr(229)), 1) = "ĵ"
-        If InStr(Vorto, Chr(254)) <> 0 Then Mid(Vorto, InStr(Vorto, Chr(254)), 1) = "ŝ"
-        If InStr(Vorto, Chr(253)) <> 0 Then Mid(Vorto, InStr(Vorto, Chr(253)), 1) = "ŭ"
-        If InStr(Vorto, Chr(253)) <> 0 Then Mid(Vorto, InStr(Vorto, Chr(253)), 1) = "ŭ"
+        Do While InStr(Vorto, Chr(230)) <> 0 : Mid(Vorto, InStr(Vorto, Chr(230)), 1) = "ĉ" : Loop
+        Do While InStr(Vorto, Chr(248)) <> 0 : Mid(Vorto, InStr(Vorto, Chr(248)), 1) = "ĝ" : Loop
+        Do While InStr(Vorto, Chr(240)) <> 0 : Mid(Vorto, InStr(Vorto, Chr(240)), 1) = "ĥ" : Loop
+        Do While InStr(Vorto, Chr(229)) <> 0 : Mid(Vorto, InStr(Vorto, Chr(229)), 1) = "ĵ" : Loop
+        Do While InStr(Vorto, Chr(254)) <> 0 : Mid(Vorto, InStr(Vorto, Chr(254)), 1) = "ŝ" : Loop
+        Do While InStr(Vorto, Chr(253)) <> 0 : Mid(Vorto, InStr(Vorto, Chr(253)), 1) = "ŭ" : Loop
+        Do While InStr(Vorto, Chr(253)) <> 0 : Mid(Vorto, InStr(Vorto, Chr(253)), 1) = "ŭ" : Loop
     End Sub
 End Class

@@ -25,6 +25,7 @@ Public Class ListEspTests
         Assert.Equal("kato", Zoek(L, " kato"))
         Assert.Equal("domo domo komo", Zoek(L, "?omo"))
         Assert.Equal("domo domo", Zoek(L, "d*o"))
+        Assert.Equal("kometo", Zoek(L, "k*ometo"))
         ' Two wildcards are refused with a message.
         L.AnderWoordKnop.PerformClick()
         Typ(L.TextWoord, "d?m*")
@@ -46,6 +47,11 @@ Public Class ListEspTests
         Assert.Equal("domo domo kometo komo", Zoek(L, "*om"))
         ' The second entry of the whole word comes after the first.
         Assert.Equal("domo domo", Zoek(L, " domo"))
+    End Sub
+
+    <Fact>
+    Sub EachCodedLetterStandsAsItsLetter()
+        Assert.Equal("ŝanĝiĝi", Zoek(Open(), "qanyiy"))
     End Sub
 
     <Fact>
