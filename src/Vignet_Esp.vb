@@ -93,7 +93,7 @@ Public Class Vignet_Esp
                             P = InStr(Uitleg, "yyy")
                             If P = 0 Then Exit Do
                             ' Replaces one "yyy" per pass until none is left.
-                            Uitleg = Mid(Uitleg, 1, P - 1) + "xzxz" + Mid(Uitleg, P + 3, Len(Uitleg) - Len(Vorto))
+                            Uitleg = Mid(Uitleg, 1, P - 1) + "xzxz" + Mid(Uitleg, P + 3, Len(Uitleg))
 
                         Loop While P <> 0
 
@@ -114,6 +114,7 @@ Public Class Vignet_Esp
                         X = X + 1
                     End If
                 Next
+                [OF].Close()
                 'Dit moet hier gebeuren i.v.m. de RichtTextBox
                 RichTextBox1.Text = Nomo
             Next

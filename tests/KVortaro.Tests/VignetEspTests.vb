@@ -7,6 +7,9 @@ Public Class VignetEspTests
         Assert.Equal({"ĉielo", "ĉielo - % La spaco super la tero, kie videblas la Suno kaj la steloj.", "", "La loĝejo de la dioj.", "", New String("="c, 85), "kometo"}, Regels(V.RichTextBox1).Take(7))
         Assert.Contains("planedo", Regels(V.RichTextBox1))
         Assert.Equal("La vortaro enhavas  3- foje la vinjeton 'astronomio'", V.KeuzeText.Text)
+        ' The search closes each letter file it read.
+        Using New IO.FileStream(IO.Path.Combine(Application.StartupPath, "KK.TXT"), IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.None)
+        End Using
         V.AnderWoordKnop.PerformClick()
         Assert.True(V.Lijst2.Visible)
         Assert.False(V.RichTextBox1.Visible)
