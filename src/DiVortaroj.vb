@@ -131,9 +131,6 @@ Label1:
         Do While InStr(UVorto, Chr(253)) <> 0
             Mid(UVorto, InStr(UVorto, Chr(253)), 1) = "ŭ"
         Loop
-        Do While InStr(UVorto, Chr(253)) <> 0
-            Mid(UVorto, InStr(UVorto, Chr(253)), 1) = "ŭ"
-        Loop
         If Letter = "  " Or Letter = "--" Then
             ZoekenKnopEsp.Visible = False
             OpkuisenEsp()

@@ -434,6 +434,5 @@ ER1:    Me.Lijst1.Cursor = System.Windows.Forms.Cursors.Default
         Do While InStr(Vorto, Chr(229)) <> 0 : Mid(Vorto, InStr(Vorto, Chr(229)), 1) = "ĵ" : Loop
         Do While InStr(Vorto, Chr(254)) <> 0 : Mid(Vorto, InStr(Vorto, Chr(254)), 1) = "ŝ" : Loop
         Do While InStr(Vorto, Chr(253)) <> 0 : Mid(Vorto, InStr(Vorto, Chr(253)), 1) = "ŭ" : Loop
-        Do While InStr(Vorto, Chr(253)) <> 0 : Mid(Vorto, InStr(Vorto, Chr(253)), 1) = "ŭ" : Loop
     End Sub
 End Class
