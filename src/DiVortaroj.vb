@@ -21,7 +21,6 @@ Partial Public Class DiVortaroj
 
     Private Sub TextWoord_KeyPress(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles TextWoord.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        Dim path$ = Application.StartupPath & "\"
         Dim read As System.IO.StreamReader = Nothing
 
         TextWoord.Focus()

@@ -72,7 +72,6 @@ Public Class Esperanto
         ' A KeyPress arrives before the text box inserts the character, so this handler builds the
         ' word itself and can swap the character that will be inserted.
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        Dim Towards As String = Application.StartupPath & "\"
         Dim TXT As StreamReader = Nothing
         Dim I, IJ As Integer
 
@@ -149,8 +148,8 @@ controle:
         If TROV = 0 Then TROV = 1
         ' One file per initial letter. Example: "kato" opens kk.TXT, or kk.TXX in alphabetical
         ' mode.
-        If Alfa = 1 Then TXT = File.OpenText(Towards & Letter & ".TXT")    ' Kompleta ordo
-        If Alfa = 0 Then TXT = File.OpenText(Towards & Letter & ".TXX")    ' Alfabeta ordo
+        If Alfa = 1 Then TXT = File.OpenText(Pad & Letter & ".TXT")    ' Kompleta ordo
+        If Alfa = 0 Then TXT = File.OpenText(Pad & Letter & ".TXX")    ' Alfabeta ordo
         ' Reads at most 7000 lines. The loop stops at a line with no space or an empty headword;
         ' at end of file ReadLine gives Nothing, and InStr returns 0 for it.
         For I = 1 To 7000

@@ -36,8 +36,6 @@ Public Class List_Esp
     Private Sub TextWoord_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles TextWoord.KeyPress
 
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        Dim FILELOC As String = Application.StartupPath & "\"
-        Dim LetterOpen As System.IO.StreamReader = Nothing  'To open First Letter File
 
 
         Me.TextWoord.Focus()
@@ -144,7 +142,6 @@ ER1:
     Sub Opzoeken()
         Dim Z4, ZX, ZY, ZP As Object
         Dim XP, ZZ As Integer
-        Dim FILELOC As String = Application.StartupPath & "\"
         Dim LetterOpen As System.IO.StreamReader = Nothing  'To open First Letter File
         'modif 1.1.8
         On Error Resume Next
@@ -189,7 +186,7 @@ ER1:
 
             Letter = L(ZZ)
 
-            LetterOpen = File.OpenText(FILELOC & Letter & ".TXT")
+            LetterOpen = File.OpenText(Pad & Letter & ".TXT")
             For ZX = 1 To 5000
 
                 Gegevens = LetterOpen.ReadLine    'Read data off one line in file

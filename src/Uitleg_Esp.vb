@@ -52,7 +52,6 @@ Public Class Uitleg_Esp
     ''' headword, explanation, a blank line and Lijn1, then the count.
     ''' </summary>
     Sub Zoeken()
-        Dim Pad As String = Application.StartupPath & "\"
         Dim [OF] As StreamReader = Nothing
 
         ZoekUitleg = LCase(TextWoord.Text)

@@ -39,7 +39,7 @@ Module Variabelen
     Public Naam As String       'acces to the user name
 
     '###############################variables for file declarations
-    Public file_name As String = Application.StartupPath & "\"  'file名
+    Public Pad As String = Application.StartupPath & "\"  'the program's folder, where the letter files lie
     Public Gegevens As String   'words of the dictionary make up from kapvorto#uitleg
     Public GegevensVort As String
     Public Vortaro As String    'the name of the individual contained text file

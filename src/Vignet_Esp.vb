@@ -42,7 +42,6 @@ Public Class Vignet_Esp
         If PRG = 0 Then
         Else 'Hoofdmenu
             Dim [OF] As System.IO.StreamReader = Nothing
-            Dim Pad As String = Application.StartupPath & "\"
             Dim W As String
 
             ' The list and RichTextBox1 share the same place on the form, so one is hidden while
