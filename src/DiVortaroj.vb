@@ -1,5 +1,5 @@
 Partial Public Class DiVortaroj
-    Private Sub Esperanto_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub DiVortaroj_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         OpkuisenEsp()
         TextWoord.Focus()
         ProgressBar1.ForeColor = Color.PowderBlue

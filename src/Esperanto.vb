@@ -446,44 +446,44 @@ klaar:
     ''' <summary>
     ''' The three picture boxes overlap. Clicking one hides the other two so it can be seen whole.
     ''' </summary>
-    Private Sub PictureBox1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
+    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
         PictureBox1.Visible = True
         PictureBox2.Visible = False
         PictureBox3.Visible = False
     End Sub
-    Private Sub PictureBox2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
+    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
         PictureBox1.Visible = False
         PictureBox2.Visible = True
         PictureBox3.Visible = False
     End Sub
-    Private Sub PictureBox3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
+    Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
         PictureBox1.Visible = False
         PictureBox2.Visible = False
         PictureBox3.Visible = True
     End Sub
     Sub ToonFiguur1()
         ' The system's own separator: under Mono, Image.FromFile does not map a "\" in the path.
-        Dim Towards = Path.Combine(Application.StartupPath, "Figuroj") & Path.DirectorySeparatorChar
+        Dim FiguurPad = Path.Combine(Application.StartupPath, "Figuroj") & Path.DirectorySeparatorChar
         PictureBox1.Visible = True
         FiguurWeg.Visible = True
         ' Image.FromFile throws if the bitmap is missing, and it keeps the file open while the
         ' image is in use.
         If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
-        PictureBox1.Image = Drawing.Image.FromFile(Towards + Figuur + ".bmp")
+        PictureBox1.Image = Drawing.Image.FromFile(FiguurPad + Figuur + ".bmp")
     End Sub
     Sub ToonFiguur2()
-        Dim toewards = Path.Combine(Application.StartupPath, "Figuroj") & Path.DirectorySeparatorChar
+        Dim FiguurPad = Path.Combine(Application.StartupPath, "Figuroj") & Path.DirectorySeparatorChar
         PictureBox2.Visible = True
         FiguurWeg.Visible = True
         If PictureBox2.Image IsNot Nothing Then PictureBox2.Image.Dispose()
-        PictureBox2.Image = Drawing.Image.FromFile(toewards + Figuur + ".bmp")
+        PictureBox2.Image = Drawing.Image.FromFile(FiguurPad + Figuur + ".bmp")
     End Sub
     Sub ToonFiguur3()
-        Dim toewards = Path.Combine(Application.StartupPath, "Figuroj") & Path.DirectorySeparatorChar
+        Dim FiguurPad = Path.Combine(Application.StartupPath, "Figuroj") & Path.DirectorySeparatorChar
         PictureBox3.Visible = True
         FiguurWeg.Visible = True
         If PictureBox3.Image IsNot Nothing Then PictureBox3.Image.Dispose()
-        PictureBox3.Image = Drawing.Image.FromFile(toewards + Figuur + ".bmp")
+        PictureBox3.Image = Drawing.Image.FromFile(FiguurPad + Figuur + ".bmp")
     End Sub
     Private Sub FiguurWeg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FiguurWeg.Click
         PictureBox1.Visible = False
@@ -587,14 +587,14 @@ klaar:
         ProgressBar1.ForeColor = Color.Gray
         Call Kompleta_Vortaro()
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlfaKnop.Click
+    Private Sub AlfaKnop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlfaKnop.Click
         Call OpkuisenEsp()
         AlfaKnop.Visible = True
         Alfa = 0
         ProgressBar1.ForeColor = Color.Green
         Call Alfa_Vortaro()
     End Sub
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         HLP = -1 : Help.Show()
     End Sub
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click

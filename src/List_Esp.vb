@@ -5,7 +5,7 @@ Public Class List_Esp
         Me.Close()
         Hoofdmenu.Show()
     End Sub
-    Private Sub UitgEsp_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub List_Esp_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Call Letters()
         PRG = 2
         Call OpkuisenEspx()

@@ -37,7 +37,7 @@ Public Class Vignet_Esp
     End Sub
 
     'GOEDE CODE beknopt en zwaar
-    Private Sub Lijst1_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lijst2.SelectedIndexChanged
+    Private Sub Lijst2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lijst2.SelectedIndexChanged
         ' When opened from Help the list is only for reading, and picking a label does nothing.
         If PRG = 0 Then
         Else 'Hoofdmenu
