@@ -14,7 +14,7 @@ Partial Public Class DiVortaroj
     Private Sub TextWoord_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles TextWoord.KeyDown
         Dim KeyCode As Short = eventArgs.KeyCode
         XYZ = 0
-        If KeyCode = 8 Then
+        If KeyCode = Keys.Back Then
             XYZ = -1
         End If
     End Sub
@@ -25,13 +25,13 @@ Partial Public Class DiVortaroj
 
         TextWoord.Focus()
         On Error GoTo 0
-      If KeyAscii = 13 And Vorto = "" Then
+      If KeyAscii = Keys.Enter And Vorto = "" Then
          ZoekenKnopEsp.Visible = False
          AnderWoordEsp.Visible = True
          OpkuisenEsp()
-         GoTo Label2
+         GoTo klaar2
       End If
-      If KeyAscii = 13 Then
+      If KeyAscii = Keys.Enter Then
          ZoekenKnopEsp.Visible = False
          AnderWoordEsp.Visible = True
          VolgendeKnopEsp.Visible = True
@@ -51,38 +51,38 @@ Partial Public Class DiVortaroj
       ElseIf KeyAscii = 7 Then
          KeyAscii = 248
       ElseIf KeyAscii = 32 Then
-         GoTo Label0
-      ElseIf XYZ = 0 And KeyAscii = 8 Then
+         GoTo klaar
+      ElseIf XYZ = 0 And KeyAscii = Keys.Back Then
          KeyAscii = 240
-      ElseIf XYZ And KeyAscii = 8 Then
+      ElseIf XYZ And KeyAscii = Keys.Back Then
          If Len(Vorto) = 1 Then
             ZoekenKnopEsp.Visible = True
             OpkuisenEsp()
-            GoTo Label2
+            GoTo klaar2
          End If
          Vorto = Mid$(Vorto, 1, Len(Vorto) - 1)
          UVorto = Mid$(UVorto, 1, Len(Vorto))
-         GoTo Label1
+         GoTo controle
       ElseIf KeyAscii = 10 Then
          KeyAscii = 229
       ElseIf KeyAscii = 19 Then
          KeyAscii = 254
       ElseIf KeyAscii = 32 Then
-         GoTo Label0
+         GoTo klaar
       ElseIf KeyAscii = 45 Then
-         GoTo Label0
+         GoTo klaar
       ElseIf KeyAscii = 229 Then
-         GoTo Label0
+         GoTo klaar
       ElseIf KeyAscii = 230 Then
-         GoTo Label0
+         GoTo klaar
       ElseIf KeyAscii = 240 Then
-         GoTo Label0
+         GoTo klaar
       ElseIf KeyAscii = 248 Then
-         GoTo Label0
+         GoTo klaar
       ElseIf KeyAscii = 253 Then
-         GoTo Label0
+         GoTo klaar
       ElseIf KeyAscii = 254 Then
-         GoTo Label0
+         GoTo klaar
       ElseIf KeyAscii = 113 Then
          KeyAscii = 254
       ElseIf KeyAscii = 119 Then
@@ -93,12 +93,12 @@ Partial Public Class DiVortaroj
          KeyAscii = 248
       ElseIf KeyAscii < 65 Or KeyAscii > 122 Then
          KeyAscii = 0
-         GoTo Label2
+         GoTo klaar2
       ElseIf KeyAscii > 90 And KeyAscii < 97 Then
          KeyAscii = 0
-         GoTo Label2
+         GoTo klaar2
       End If
-Label0:
+klaar:
       ' KeyPress fires before the TextBox inserts the character, so the new character is appended
       ' by hand to get the full search word.
       Vorto = TextWoord.Text & Chr(KeyAscii)
@@ -107,8 +107,8 @@ Label0:
          ZoekenKnopEsp.Visible = True
          AnderWoordEsp.Visible = False
       End If
-' Backspace jumps here with Vorto and UVorto already shortened, skipping the append at Label0.
-Label1:
+' Backspace jumps here with Vorto and UVorto already shortened, skipping the append at klaar.
+controle:
         InstellenLetter()
         ' UVorto is the form compared against the file, so placeholders are turned back into the
         ' real Esperanto letters. Vorto keeps the placeholders.
@@ -133,68 +133,60 @@ Label1:
         If Letter = "  " Or Letter = "--" Then
             ZoekenKnopEsp.Visible = False
             OpkuisenEsp()
-            GoTo Label2
+            GoTo klaar2
         End If
         If Letter = "" Then
             ZoekenKnopEsp.Visible = False
             OpkuisenEsp()
-            GoTo Label2
+            GoTo klaar2
         End If
-        If Asc(Letter) = 13 Then
+        If Asc(Letter) = Keys.Enter Then
             ZoekenKnopEsp.Visible = False
-            GoTo Label2
+            GoTo klaar2
         End If
         If TROV = 0 Then TROV = 1
         TextBox6.Text = Vortaro + " vortaro"
 
-        TextWoord.Font = New Font("Arial", Punt, FontStyle.Bold, GraphicsUnit.Point, CType(1, Byte))
-        TextBox3.Font = New Font("Arial", 12, FontStyle.Bold, GraphicsUnit.Point, CType(1, Byte))
-        Lijst.Font = New Font("Arial", 12, FontStyle.Bold, GraphicsUnit.Point, CType(1, Byte))
-        TextWoord.Font = New Font("UKVortaro", 14, FontStyle.Bold, GraphicsUnit.Point, CType(1, Byte))
+        TextWoord.Font = New Font("Arial", Punt, FontStyle.Bold, GraphicsUnit.Point, 1)
+        TextBox3.Font = New Font("Arial", 12, FontStyle.Bold, GraphicsUnit.Point, 1)
+        Lijst.Font = New Font("Arial", 12, FontStyle.Bold, GraphicsUnit.Point, 1)
+        TextWoord.Font = New Font("UKVortaro", 14, FontStyle.Bold, GraphicsUnit.Point, 1)
 
         ' Each enabled language flag reopens read, so if several flags are set, the last one (PRT)
         ' decides which file is read.
-        If Variabelen.ANG Then
-            Dim p As String = Application.StartupPath & "\ANG\"
-            read = System.IO.File.OpenText(p & Letter & ".TXT")
+        If ANG Then
+            read = System.IO.File.OpenText(Pad & "ANG\" & Letter & ".TXT")
         End If
 
-        If Variabelen.FRA Then
-            Dim p As String = Application.StartupPath & "\FRA\"
-            read = System.IO.File.OpenText(p & Letter & ".TXT")
+        If FRA Then
+            read = System.IO.File.OpenText(Pad & "FRA\" & Letter & ".TXT")
         End If
 
-        If Variabelen.GER Then
-            Dim p As String = Application.StartupPath & "\GER\"
-            read = System.IO.File.OpenText(p & Letter & ".TXT")
+        If GER Then
+            read = System.IO.File.OpenText(Pad & "GER\" & Letter & ".TXT")
         End If
 
-        If Variabelen.HIS Then
-            Dim p As String = Application.StartupPath & "\HIS\"
-            read = System.IO.File.OpenText(p & Letter & ".TXT")
+        If HIS Then
+            read = System.IO.File.OpenText(Pad & "HIS\" & Letter & ".TXT")
         End If
 
-        If Variabelen.HUN Then
-            Dim p As String = Application.StartupPath & "\HUN\"
-            read = System.IO.File.OpenText(p & Letter & ".TXT")
+        If HUN Then
+            read = System.IO.File.OpenText(Pad & "HUN\" & Letter & ".TXT")
         End If
 
-        If Variabelen.ITA Then
-            Dim p As String = Application.StartupPath & "\ITA\"
-            read = System.IO.File.OpenText(p & Letter & ".TXT")
+        If ITA Then
+            read = System.IO.File.OpenText(Pad & "ITA\" & Letter & ".TXT")
         End If
 
-        If Variabelen.NED Then
-            Dim p As String = Application.StartupPath & "\NED\"
-            TextBox3.Font = New Font("UKVortaro", 12, FontStyle.Bold, GraphicsUnit.Point, CType(1, Byte))
-            Lijst.Font = New Font("UKVortaro", 12, FontStyle.Bold, GraphicsUnit.Point, CType(1, Byte))
-            TextWoord.Font = New Font("UKVortaro", 14, FontStyle.Bold, GraphicsUnit.Point, CType(1, Byte))
-            read = System.IO.File.OpenText(p & Letter & ".TXT")
+        If NED Then
+            TextBox3.Font = New Font("UKVortaro", 12, FontStyle.Bold, GraphicsUnit.Point, 1)
+            Lijst.Font = New Font("UKVortaro", 12, FontStyle.Bold, GraphicsUnit.Point, 1)
+            TextWoord.Font = New Font("UKVortaro", 14, FontStyle.Bold, GraphicsUnit.Point, 1)
+            read = System.IO.File.OpenText(Pad & "NED\" & Letter & ".TXT")
         End If
 
-        If Variabelen.PRT Then
-            Dim p As String = Application.StartupPath & "\PRT\"
-            read = System.IO.File.OpenText(p & Letter & ".TXT")
+        If PRT Then
+            read = System.IO.File.OpenText(Pad & "PRT\" & Letter & ".TXT")
         End If
 
         ' Each line is "headword y definition". Reading stops at the first line with no "y", at an
@@ -243,7 +235,7 @@ Label1:
             Console.Beep()
             Console.Beep()
 
-            GoTo Label2
+            GoTo klaar2
         End If
         If TROV = 1 Then
             VorigeKnopEsp.Visible = False
@@ -253,7 +245,7 @@ Label1:
             VolgendeKnopEsp.Visible = False
             VorigeKnopEsp.Visible = True
         End If
-Label2:
+klaar2:
         eventArgs.KeyChar = Chr(KeyAscii)
         If KeyAscii = 0 Then eventArgs.Handled = True
     End Sub
@@ -301,7 +293,7 @@ Label2:
 
     Public Sub Schermopvullen()
         If TROV > N Then
-            GoTo Label1
+            Exit Sub
         End If
         ' The value is a percentage of position in the file. For example, TROV 50 of N 200 gives
         ' 25.
@@ -328,7 +320,7 @@ Label2:
         For i = 1 To Len(Gegevens)
             If Mid(Gegevens, i, 1) = "x" Or Mid(Gegevens, i, 1) = "w" Then
                 If Mid(Gegevens, i + 1, 1) = "z" Then
-                    Mid(Gegevens, i, 2) = Chr(13) & Chr(10)
+                    Mid(Gegevens, i, 2) = vbCrLf
                 End If
             End If
         Next i
@@ -342,20 +334,18 @@ Label2:
         End If
         If TROV > N Then
             OpkuisenEsp()
-            GoTo Label2
+            Exit Sub
         End If
         For j = TROV To Eindelijst
             Lijst.Items.Add(Woord(j))
         Next j
-Label2:
-Label1:
     End Sub
 
     Private Sub Lijst_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Lijst.SelectedIndexChanged
         TextBox3.Visible = True
         TextBox3.Clear()
         If Lijst.Text = "" Then
-            GoTo Label1
+            Exit Sub
         End If
         UVorto = Trim(Lijst.Text)
         If TROV > N Then
@@ -383,7 +373,6 @@ Label1:
             VolgendeKnopEsp.Visible = False
             VorigeKnopEsp.Visible = True
         End If
-Label1:
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
