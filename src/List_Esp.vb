@@ -42,12 +42,12 @@ Public Class List_Esp
         On Error GoTo 0
 
         'Use UKodo code
-        If KeyAscii = 13 And UVorto = "" Then  ' Enter press?
+        If KeyAscii = Keys.Enter And UVorto = "" Then  ' Enter press?
             ' Enter on empty input resets the screen instead of searching.
             Me.ZoekKnop.Visible = False
             Call OpkuisenEspx()
             GoTo ER1
-        ElseIf KeyAscii = 13 Then 'Do the search
+        ElseIf KeyAscii = Keys.Enter Then 'Do the search
             Me.ZoekKnop.Visible = False
             Call Opzoeken()
             Call SchermOpvullen()
@@ -69,9 +69,9 @@ Public Class List_Esp
             KeyAscii = 254          'does <ŝ> 'UKODO
         ElseIf KeyAscii = 21 Then   'ctrl U
             KeyAscii = 253          'does <ŭ> 'UKODO
-        ElseIf XYZ = 0 And KeyAscii = 8 Then 'BS
+        ElseIf XYZ = 0 And KeyAscii = Keys.Back Then 'BS
             KeyAscii = 240          'does <ĥ> 'UKODO
-        ElseIf XYZ And KeyAscii = 8 Then
+        ElseIf XYZ And KeyAscii = Keys.Back Then
             If Len(UVorto) = 0 Then
                 Me.ZoekKnop.Visible = False
                 Call OpkuisenEspx()

@@ -29,12 +29,12 @@ Public Class Uitleg_Esp
     Private Sub TextWoord_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles TextWoord.KeyPress
         ' The same keys as in List_Esp give the codes that Zoeken turns into ĉ ĝ ĥ ĵ ŝ ŭ.
         Select Case Asc(eventArgs.KeyChar)
-            Case 13
+            Case Keys.Enter
                 eventArgs.Handled = True
                 If TextWoord.Text = "" Then Call OpkuisenUitleg() Else Call Zoeken()
             Case 3, 120 : eventArgs.KeyChar = Chr(230)
             Case 7, 121 : eventArgs.KeyChar = Chr(248)
-            Case 8 : If XYZ = 0 Then eventArgs.KeyChar = Chr(240)
+            Case Keys.Back : If XYZ = 0 Then eventArgs.KeyChar = Chr(240)
             Case 10, 119 : eventArgs.KeyChar = Chr(229)
             Case 19, 113 : eventArgs.KeyChar = Chr(254)
             Case 21 : eventArgs.KeyChar = Chr(253)
