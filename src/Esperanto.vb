@@ -282,7 +282,6 @@ klaar:
         Button4.Visible = False
         Button6.Visible = False
         TextBox3.Visible = True
-        TextBox3.Visible = True
         TextBox3.Clear()
         TextBox3.Font = New Font("UKVortaro", 12, FontStyle.Bold)
         TextBox1.Clear()
